@@ -281,7 +281,7 @@ Partial Public Class frmDice1
     ''' single Tag cannot equal both 1 and 2. Ticking both boxes therefore hides every die showing 1
     ''' or 2, and unticking one box leaves the other box's dice hidden.
     ''' </summary>
-    Private Sub cbx2_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cbx2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbx2.CheckedChanged
         ' As in cbx1, unticking shows every die whose Tag is 2 at this moment. A die re-tagged
         ' while hidden is not shown here. A die shown for another reason stays shown.
         If cbx2.Checked = False Then
