@@ -127,6 +127,32 @@ Public Class DiceTests
     End Sub
 
     <Test>
+    Public Sub ResetFormClearsTheWindowAndKeepsTheQuantity(<ValueSource("Forms")> form As Type)
+        Dim f As Form = Open(form)
+        ChooseQty(f, 5)
+        Click(f, "btnDiceRoll")
+        CType(Find(f, "cbx" & CStr(Pbx(f, 1).Tag)), CheckBox).Checked = True
+        Click(f, "btnResetForm")
+        For n As Integer = 1 To 40
+            Assert.That(Pbx(f, n).Image, [Is].Null, "pbx" & n)
+            Assert.That(Pbx(f, n).Tag, [Is].Null, "pbx" & n)
+            Assert.That(Pbx(f, n).Visible, [Is].True, "pbx" & n)
+        Next
+        For k As Integer = 1 To 6
+            Assert.That(CType(Find(f, "cbx" & k), CheckBox).Checked, [Is].False)
+        Next
+        Assert.That(Find(f, "btnDiceRoll").Enabled, [Is].True)
+        Assert.That(Find(f, "gbxFilterDice").Enabled, [Is].False)
+        Assert.That(Find(f, "btnRollAgain").Enabled, [Is].False)
+        Assert.That(Find(f, "btnResetForm").Enabled, [Is].False)
+        Click(f, "btnDiceRoll")
+        For n As Integer = 1 To 5
+            Assert.That(Pbx(f, n).Tag, [Is].AnyOf(Faces), "pbx" & n)
+        Next
+        Assert.That(Pbx(f, 6).Tag, [Is].Null)
+    End Sub
+
+    <Test>
     Public Sub ExitClosesTheWindow(<ValueSource("Forms")> form As Type)
         Dim f As Form = Open(form)
         Click(f, "ExitToolStripMenuItem")
