@@ -4,7 +4,7 @@
 # Usage: bash pictures.sh FOLDER   (the folder the program or the tests run from)
 set -e
 here=$(dirname "$0")
-folder=$(grep -o -m1 '"C:\\[^"]*\\dice\\"' "$here/src/frmDice2.2.vb" | tr -d '"')
+folder=$(grep -o -m1 '"C:\\[^"]*\\dice\\"' "$here/src/frmDice2.RollExitColour.vb" | tr -d '"')
 for f in "$here"/src/images/dice/*; do
     cp "$f" "$1/$folder$(basename "$f")"
 done
