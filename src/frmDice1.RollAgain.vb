@@ -225,7 +225,7 @@ Partial Public Class frmDice1
 
         ' Holds the rolled face as text, because the same value is used both in the image file
         ' name and as the stored Tag.
-        Dim temp1 As String
+        Dim strDiceNumber As String
 
         ' Tag is an Object compared with an Integer, so the comparison is late-bound. A Tag of "4"
         ' from an earlier roll is converted to the number 4 and counts as live, while the 0 set in
@@ -243,12 +243,12 @@ Partial Public Class frmDice1
             ' A roll of 4 with strDiceColor set to "Red" builds the name "Red_4.png" in the dice
             ' folder. The colour string must match the prefix of the image files. If no file
             ' matches, Image.FromFile throws and the remaining slots are not rolled.
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx1.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx1.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
             ' The face is stored as a string, so anything reading Tag gets "1" to "6". A rolled
             ' slot returns to Tag 0 only if it is hidden before the next click. Every visible die
             ' that has been rolled once is therefore rolled again on each click.
-            pbx1.Tag = temp1
+            pbx1.Tag = strDiceNumber
         End If
         ' Every slot repeats the block above with only the control name changed. A change to the
         ' Tag marker, the path or the file name pattern has to be made in all forty blocks of both
@@ -257,313 +257,313 @@ Partial Public Class frmDice1
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx2.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx2.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx2.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx2.Tag = strDiceNumber
         End If
         If pbx3.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx3.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx3.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx3.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx3.Tag = strDiceNumber
         End If
         If pbx4.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx4.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx4.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx4.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx4.Tag = strDiceNumber
         End If
         If pbx5.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx5.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx5.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx5.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx5.Tag = strDiceNumber
         End If
         If pbx6.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx6.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx6.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx6.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx6.Tag = strDiceNumber
         End If
         If pbx7.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx7.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx7.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx7.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx7.Tag = strDiceNumber
         End If
         If pbx8.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx8.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx8.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx8.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx8.Tag = strDiceNumber
         End If
         If pbx9.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx9.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx9.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx9.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx9.Tag = strDiceNumber
         End If
         If pbx10.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx10.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx10.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx10.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx10.Tag = strDiceNumber
         End If
         If pbx11.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx11.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx11.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx11.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx11.Tag = strDiceNumber
         End If
         If pbx12.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx12.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx12.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx12.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx12.Tag = strDiceNumber
         End If
         If pbx13.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx13.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx13.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx13.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx13.Tag = strDiceNumber
         End If
         If pbx14.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx14.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx14.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx14.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx14.Tag = strDiceNumber
         End If
         If pbx15.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx15.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx15.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx15.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx15.Tag = strDiceNumber
         End If
         If pbx16.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx16.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx16.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx16.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx16.Tag = strDiceNumber
         End If
         If pbx17.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx17.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx17.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx17.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx17.Tag = strDiceNumber
         End If
         If pbx18.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx18.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx18.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx18.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx18.Tag = strDiceNumber
         End If
         If pbx19.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx19.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx19.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx19.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx19.Tag = strDiceNumber
         End If
         If pbx20.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx20.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx20.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx20.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx20.Tag = strDiceNumber
         End If
         If pbx21.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx21.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx21.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx21.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx21.Tag = strDiceNumber
         End If
         If pbx22.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx22.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx22.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx22.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx22.Tag = strDiceNumber
         End If
         If pbx23.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx23.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx23.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx23.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx23.Tag = strDiceNumber
         End If
         If pbx24.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx24.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx24.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx24.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx24.Tag = strDiceNumber
         End If
         If pbx25.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx25.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx25.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx25.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx25.Tag = strDiceNumber
         End If
         If pbx26.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx26.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx26.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx26.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx26.Tag = strDiceNumber
         End If
         If pbx27.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx27.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx27.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx27.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx27.Tag = strDiceNumber
         End If
         If pbx28.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx28.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx28.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx28.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx28.Tag = strDiceNumber
         End If
         If pbx29.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx29.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx29.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx29.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx29.Tag = strDiceNumber
         End If
         If pbx30.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx30.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx30.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx30.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx30.Tag = strDiceNumber
         End If
         If pbx31.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx31.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx31.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx31.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx31.Tag = strDiceNumber
         End If
         If pbx32.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx32.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx32.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx32.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx32.Tag = strDiceNumber
         End If
         If pbx33.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx33.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx33.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx33.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx33.Tag = strDiceNumber
         End If
         If pbx34.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx34.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx34.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx34.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx34.Tag = strDiceNumber
         End If
         If pbx35.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx35.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx35.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx35.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx35.Tag = strDiceNumber
         End If
         If pbx36.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx36.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx36.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx36.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx36.Tag = strDiceNumber
         End If
         If pbx37.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx37.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx37.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx37.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx37.Tag = strDiceNumber
         End If
         If pbx38.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx38.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx38.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx38.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx38.Tag = strDiceNumber
         End If
         If pbx39.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx39.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx39.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx39.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx39.Tag = strDiceNumber
         End If
         If pbx40.Tag <> 0 Then
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop While Not (intRandomNumber >= 1 And intRandomNumber <= 6)
-            temp1 = Convert.ToString(intRandomNumber)
-            pbx40.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & temp1 & ".png")
-            pbx40.Tag = temp1
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx40.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx40.Tag = strDiceNumber
         End If
 
         ' The six result checkboxes are cleared only after every die has been rolled. An image

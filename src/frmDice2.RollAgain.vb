@@ -300,7 +300,7 @@ Partial Public Class frmDice2
 
         ' One variable is shared by all forty rolling blocks. Each block assigns it before use, so
         ' no face carries over from one die to the next.
-        Dim strDiceNumer As String
+        Dim strDiceNumber As String
 
         ' Tag is an Object, so this comparison is late-bound. A face stored as the String "1" to
         ' "6" compares as its number and counts as nonzero. A die once rolled is therefore rolled
@@ -315,16 +315,16 @@ Partial Public Class frmDice2
 
             ' The face becomes text, e.g. 4 becomes "4". That one string serves both as the file
             ' name part and as the stored Tag.
-            strDiceNumer = Convert.ToString(intRandomNumber)
+            strDiceNumber = Convert.ToString(intRandomNumber)
             ' The file name is the colour, an underscore, then the face: a roll of 4 loads
             ' "<strDiceColor>_4.png" from the dice image folder. The colour is read at roll time,
             ' so changing it and re-rolling recolours every die in play. If the file is missing,
             ' FromFile throws. Dice before this one already show new faces, dice after it keep
             ' their old ones, and the checkboxes stay as they were.
-            pbx1.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
+            pbx1.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
             ' Tag now holds a String, while the blanking pass stores an Integer. Any code reading
             ' Tag must handle both types.
-            pbx1.Tag = strDiceNumer
+            pbx1.Tag = strDiceNumber
         End If
 
         ' The same roll repeats for pbx2 to pbx40. A change to the face range, the file name
@@ -335,9 +335,9 @@ Partial Public Class frmDice2
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx2.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx2.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx2.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx2.Tag = strDiceNumber
         End If
 
         If pbx3.Tag <> 0 Then
@@ -347,9 +347,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx3.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx3.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx3.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx3.Tag = strDiceNumber
         End If
 
         If pbx4.Tag <> 0 Then
@@ -359,9 +359,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx4.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx4.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx4.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx4.Tag = strDiceNumber
         End If
 
         If pbx5.Tag <> 0 Then
@@ -371,9 +371,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx5.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx5.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx5.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx5.Tag = strDiceNumber
         End If
 
         If pbx6.Tag <> 0 Then
@@ -383,9 +383,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx6.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx6.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx6.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx6.Tag = strDiceNumber
         End If
 
         If pbx7.Tag <> 0 Then
@@ -395,9 +395,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx7.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx7.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx7.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx7.Tag = strDiceNumber
         End If
 
         If pbx8.Tag <> 0 Then
@@ -407,9 +407,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx8.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx8.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx8.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx8.Tag = strDiceNumber
         End If
 
         If pbx9.Tag <> 0 Then
@@ -419,9 +419,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx9.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx9.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx9.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx9.Tag = strDiceNumber
         End If
 
         If pbx10.Tag <> 0 Then
@@ -431,9 +431,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx10.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx10.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx10.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx10.Tag = strDiceNumber
         End If
 
         If pbx11.Tag <> 0 Then
@@ -442,9 +442,9 @@ Partial Public Class frmDice2
 
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx11.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx11.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx11.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx11.Tag = strDiceNumber
         End If
 
         If pbx12.Tag <> 0 Then
@@ -454,9 +454,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx12.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx12.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx12.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx12.Tag = strDiceNumber
         End If
 
         If pbx13.Tag <> 0 Then
@@ -466,9 +466,9 @@ Partial Public Class frmDice2
 
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx13.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx13.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx13.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx13.Tag = strDiceNumber
         End If
 
         If pbx14.Tag <> 0 Then
@@ -478,9 +478,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx14.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx14.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx14.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx14.Tag = strDiceNumber
         End If
 
         If pbx15.Tag <> 0 Then
@@ -491,9 +491,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx15.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx15.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx15.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx15.Tag = strDiceNumber
         End If
 
         If pbx16.Tag <> 0 Then
@@ -503,9 +503,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx16.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx16.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx16.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx16.Tag = strDiceNumber
         End If
 
         If pbx17.Tag <> 0 Then
@@ -515,9 +515,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx17.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx17.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx17.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx17.Tag = strDiceNumber
         End If
 
         If pbx18.Tag <> 0 Then
@@ -527,9 +527,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx18.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx18.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx18.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx18.Tag = strDiceNumber
         End If
 
         If pbx19.Tag <> 0 Then
@@ -539,9 +539,9 @@ Partial Public Class frmDice2
 
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx19.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx19.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx19.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx19.Tag = strDiceNumber
         End If
 
         If pbx20.Tag <> 0 Then
@@ -551,9 +551,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx20.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx20.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx20.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx20.Tag = strDiceNumber
         End If
 
         If pbx21.Tag <> 0 Then
@@ -563,9 +563,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx21.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx21.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx21.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx21.Tag = strDiceNumber
         End If
 
         If pbx22.Tag <> 0 Then
@@ -576,9 +576,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx22.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx22.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx22.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx22.Tag = strDiceNumber
         End If
 
         If pbx23.Tag <> 0 Then
@@ -588,9 +588,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx23.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx23.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx23.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx23.Tag = strDiceNumber
         End If
 
 
@@ -601,9 +601,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx24.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx24.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx24.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx24.Tag = strDiceNumber
         End If
 
         If pbx25.Tag <> 0 Then
@@ -613,9 +613,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx25.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx25.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx25.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx25.Tag = strDiceNumber
         End If
 
         If pbx26.Tag <> 0 Then
@@ -625,9 +625,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx26.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx26.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx26.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx26.Tag = strDiceNumber
         End If
 
         If pbx27.Tag <> 0 Then
@@ -637,9 +637,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx27.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx27.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx27.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx27.Tag = strDiceNumber
         End If
 
         If pbx28.Tag <> 0 Then
@@ -649,9 +649,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx28.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx28.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx28.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx28.Tag = strDiceNumber
         End If
 
         If pbx29.Tag <> 0 Then
@@ -661,9 +661,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx29.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx29.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx29.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx29.Tag = strDiceNumber
         End If
 
         If pbx30.Tag <> 0 Then
@@ -673,9 +673,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx30.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx30.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx30.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx30.Tag = strDiceNumber
         End If
 
         If pbx31.Tag <> 0 Then
@@ -685,9 +685,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx31.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx31.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx31.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx31.Tag = strDiceNumber
         End If
 
         If pbx32.Tag <> 0 Then
@@ -697,9 +697,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx32.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx32.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx32.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx32.Tag = strDiceNumber
         End If
 
         If pbx33.Tag <> 0 Then
@@ -709,9 +709,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx33.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx33.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx33.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx33.Tag = strDiceNumber
         End If
 
         If pbx34.Tag <> 0 Then
@@ -721,9 +721,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx34.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx34.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx34.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx34.Tag = strDiceNumber
         End If
 
         If pbx35.Tag <> 0 Then
@@ -733,9 +733,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx35.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx35.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx35.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx35.Tag = strDiceNumber
         End If
 
         If pbx36.Tag <> 0 Then
@@ -745,9 +745,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx36.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx36.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx36.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx36.Tag = strDiceNumber
         End If
 
         If pbx37.Tag <> 0 Then
@@ -757,9 +757,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx37.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx37.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx37.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx37.Tag = strDiceNumber
         End If
 
         If pbx38.Tag <> 0 Then
@@ -769,9 +769,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx38.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx38.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx38.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx38.Tag = strDiceNumber
         End If
 
         If pbx39.Tag <> 0 Then
@@ -781,9 +781,9 @@ Partial Public Class frmDice2
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
 
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx39.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx39.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx39.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx39.Tag = strDiceNumber
         End If
 
         ' This is the last die, so if every earlier image loaded, all forty slots are settled once
@@ -792,9 +792,9 @@ Partial Public Class frmDice2
             Do
                 intRandomNumber = RandomClass.Next(1, 7)
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
-            strDiceNumer = Convert.ToString(intRandomNumber)
-            pbx40.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumer & ".png")
-            pbx40.Tag = strDiceNumer
+            strDiceNumber = Convert.ToString(intRandomNumber)
+            pbx40.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strDiceNumber & ".png")
+            pbx40.Tag = strDiceNumber
         End If
 
         ' The checkboxes are cleared only after every die image has loaded. This happens on every
