@@ -66,5 +66,5 @@ Partial Class frmDice1
     Friend WithEvents cbx4 As CheckBox
     Friend WithEvents lbl4 As Label
     Friend WithEvents cbx3 As CheckBox
-    Friend WithEvents Label2 As Label
+    Friend WithEvents lbl3 As Label
 End Class

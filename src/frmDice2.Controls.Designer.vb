@@ -66,6 +66,6 @@ Partial Class frmDice2
     Friend WithEvents cbx4 As System.Windows.Forms.CheckBox
     Friend WithEvents lbl4 As System.Windows.Forms.Label
     Friend WithEvents cbx3 As System.Windows.Forms.CheckBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lbl3 As System.Windows.Forms.Label
 
 End Class

@@ -116,7 +116,7 @@ Partial Class frmDice2
         Me.cbx4 = New System.Windows.Forms.CheckBox()
         Me.lbl4 = New System.Windows.Forms.Label()
         Me.cbx3 = New System.Windows.Forms.CheckBox()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.lbl3 = New System.Windows.Forms.Label()
         Me.cbx2 = New System.Windows.Forms.CheckBox()
         Me.lbl2 = New System.Windows.Forms.Label()
         Me.mnuDice.SuspendLayout()
@@ -947,7 +947,7 @@ Partial Class frmDice2
         Me.gbxFilterDice.Controls.Add(Me.cbx4)
         Me.gbxFilterDice.Controls.Add(Me.lbl4)
         Me.gbxFilterDice.Controls.Add(Me.cbx3)
-        Me.gbxFilterDice.Controls.Add(Me.Label2)
+        Me.gbxFilterDice.Controls.Add(Me.lbl3)
         Me.gbxFilterDice.Controls.Add(Me.cbx2)
         Me.gbxFilterDice.Controls.Add(Me.lbl2)
         Me.gbxFilterDice.Controls.Add(Me.cbx1)
@@ -1023,14 +1023,14 @@ Partial Class frmDice2
         Me.cbx3.TabIndex = 48
         Me.cbx3.UseVisualStyleBackColor = True
         '
-        'Label2
+        'lbl3
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(66, 36)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(13, 13)
-        Me.Label2.TabIndex = 49
-        Me.Label2.Text = "3"
+        Me.lbl3.AutoSize = True
+        Me.lbl3.Location = New System.Drawing.Point(66, 36)
+        Me.lbl3.Name = "lbl3"
+        Me.lbl3.Size = New System.Drawing.Size(13, 13)
+        Me.lbl3.TabIndex = 49
+        Me.lbl3.Text = "3"
         '
         'cbx2
         '
