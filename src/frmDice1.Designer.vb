@@ -13,7 +13,7 @@ Partial Class frmDice1
     Friend WithEvents RedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SnotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YellowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem109 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1To9 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
@@ -22,7 +22,7 @@ Partial Class frmDice1
     Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1019 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10To19 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
@@ -32,7 +32,7 @@ Partial Class frmDice1
     Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2029 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20To29 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
@@ -42,7 +42,7 @@ Partial Class frmDice1
     Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3039 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30To39 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -19,7 +19,7 @@ Partial Class frmDice2
         Me.SnotToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.YellowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DiceQtyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem109 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem1To9 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
@@ -29,7 +29,7 @@ Partial Class frmDice2
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1019 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem10To19 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
@@ -40,7 +40,7 @@ Partial Class frmDice2
         Me.ToolStripMenuItem17 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem18 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem19 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2029 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem20To29 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem20 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem21 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem22 = New System.Windows.Forms.ToolStripMenuItem()
@@ -51,7 +51,7 @@ Partial Class frmDice2
         Me.ToolStripMenuItem27 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem28 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem29 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3039 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem30To39 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem30 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem31 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem32 = New System.Windows.Forms.ToolStripMenuItem()
@@ -253,19 +253,19 @@ Partial Class frmDice2
         '
         'DiceQtyToolStripMenuItem
         '
-        Me.DiceQtyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem109, Me.ToolStripMenuItem1019, Me.ToolStripMenuItem2029, Me.ToolStripMenuItem3039, Me.ToolStripMenuItem40})
+        Me.DiceQtyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1To9, Me.ToolStripMenuItem10To19, Me.ToolStripMenuItem20To29, Me.ToolStripMenuItem30To39, Me.ToolStripMenuItem40})
         Me.DiceQtyToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlText
         Me.DiceQtyToolStripMenuItem.Name = "DiceQtyToolStripMenuItem"
         Me.DiceQtyToolStripMenuItem.Size = New System.Drawing.Size(64, 20)
         Me.DiceQtyToolStripMenuItem.Text = "Dice Qty"
         '
-        'ToolStripMenuItem109
+        'ToolStripMenuItem1To9
         '
-        Me.ToolStripMenuItem109.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9})
-        Me.ToolStripMenuItem109.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ToolStripMenuItem109.Name = "ToolStripMenuItem109"
-        Me.ToolStripMenuItem109.Size = New System.Drawing.Size(106, 22)
-        Me.ToolStripMenuItem109.Text = "1~9"
+        Me.ToolStripMenuItem1To9.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9})
+        Me.ToolStripMenuItem1To9.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ToolStripMenuItem1To9.Name = "ToolStripMenuItem1To9"
+        Me.ToolStripMenuItem1To9.Size = New System.Drawing.Size(106, 22)
+        Me.ToolStripMenuItem1To9.Text = "1~9"
         '
         'ToolStripMenuItem1
         '
@@ -330,13 +330,13 @@ Partial Class frmDice2
         Me.ToolStripMenuItem9.Size = New System.Drawing.Size(80, 22)
         Me.ToolStripMenuItem9.Text = "9"
         '
-        'ToolStripMenuItem1019
+        'ToolStripMenuItem10To19
         '
-        Me.ToolStripMenuItem1019.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem13, Me.ToolStripMenuItem14, Me.ToolStripMenuItem15, Me.ToolStripMenuItem16, Me.ToolStripMenuItem17, Me.ToolStripMenuItem18, Me.ToolStripMenuItem19})
-        Me.ToolStripMenuItem1019.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ToolStripMenuItem1019.Name = "ToolStripMenuItem1019"
-        Me.ToolStripMenuItem1019.Size = New System.Drawing.Size(106, 22)
-        Me.ToolStripMenuItem1019.Text = "10~19"
+        Me.ToolStripMenuItem10To19.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem13, Me.ToolStripMenuItem14, Me.ToolStripMenuItem15, Me.ToolStripMenuItem16, Me.ToolStripMenuItem17, Me.ToolStripMenuItem18, Me.ToolStripMenuItem19})
+        Me.ToolStripMenuItem10To19.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ToolStripMenuItem10To19.Name = "ToolStripMenuItem10To19"
+        Me.ToolStripMenuItem10To19.Size = New System.Drawing.Size(106, 22)
+        Me.ToolStripMenuItem10To19.Text = "10~19"
         '
         'ToolStripMenuItem10
         '
@@ -408,13 +408,13 @@ Partial Class frmDice2
         Me.ToolStripMenuItem19.Size = New System.Drawing.Size(86, 22)
         Me.ToolStripMenuItem19.Text = "19"
         '
-        'ToolStripMenuItem2029
+        'ToolStripMenuItem20To29
         '
-        Me.ToolStripMenuItem2029.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem20, Me.ToolStripMenuItem21, Me.ToolStripMenuItem22, Me.ToolStripMenuItem23, Me.ToolStripMenuItem24, Me.ToolStripMenuItem25, Me.ToolStripMenuItem26, Me.ToolStripMenuItem27, Me.ToolStripMenuItem28, Me.ToolStripMenuItem29})
-        Me.ToolStripMenuItem2029.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ToolStripMenuItem2029.Name = "ToolStripMenuItem2029"
-        Me.ToolStripMenuItem2029.Size = New System.Drawing.Size(106, 22)
-        Me.ToolStripMenuItem2029.Text = "20~29"
+        Me.ToolStripMenuItem20To29.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem20, Me.ToolStripMenuItem21, Me.ToolStripMenuItem22, Me.ToolStripMenuItem23, Me.ToolStripMenuItem24, Me.ToolStripMenuItem25, Me.ToolStripMenuItem26, Me.ToolStripMenuItem27, Me.ToolStripMenuItem28, Me.ToolStripMenuItem29})
+        Me.ToolStripMenuItem20To29.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ToolStripMenuItem20To29.Name = "ToolStripMenuItem20To29"
+        Me.ToolStripMenuItem20To29.Size = New System.Drawing.Size(106, 22)
+        Me.ToolStripMenuItem20To29.Text = "20~29"
         '
         'ToolStripMenuItem20
         '
@@ -486,13 +486,13 @@ Partial Class frmDice2
         Me.ToolStripMenuItem29.Size = New System.Drawing.Size(86, 22)
         Me.ToolStripMenuItem29.Text = "29"
         '
-        'ToolStripMenuItem3039
+        'ToolStripMenuItem30To39
         '
-        Me.ToolStripMenuItem3039.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem30, Me.ToolStripMenuItem31, Me.ToolStripMenuItem32, Me.ToolStripMenuItem33, Me.ToolStripMenuItem34, Me.ToolStripMenuItem35, Me.ToolStripMenuItem36, Me.ToolStripMenuItem37, Me.ToolStripMenuItem38, Me.ToolStripMenuItem39})
-        Me.ToolStripMenuItem3039.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ToolStripMenuItem3039.Name = "ToolStripMenuItem3039"
-        Me.ToolStripMenuItem3039.Size = New System.Drawing.Size(106, 22)
-        Me.ToolStripMenuItem3039.Text = "30~39"
+        Me.ToolStripMenuItem30To39.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem30, Me.ToolStripMenuItem31, Me.ToolStripMenuItem32, Me.ToolStripMenuItem33, Me.ToolStripMenuItem34, Me.ToolStripMenuItem35, Me.ToolStripMenuItem36, Me.ToolStripMenuItem37, Me.ToolStripMenuItem38, Me.ToolStripMenuItem39})
+        Me.ToolStripMenuItem30To39.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ToolStripMenuItem30To39.Name = "ToolStripMenuItem30To39"
+        Me.ToolStripMenuItem30To39.Size = New System.Drawing.Size(106, 22)
+        Me.ToolStripMenuItem30To39.Text = "30~39"
         '
         'ToolStripMenuItem30
         '
