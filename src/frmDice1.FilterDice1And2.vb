@@ -2,7 +2,7 @@ Partial Public Class frmDice1
     Inherits System.Windows.Forms.Form
 
 
-#Region "One Horde"
+#Region "Filter Dice 1"
 
 
     ''' <summary>
@@ -274,7 +274,7 @@ Partial Public Class frmDice1
     End Sub
 
 #End Region
-#Region "Two Horde"
+#Region "Filter Dice 2"
     ''' <summary>
     ''' Mirrors the cbx1 handler with the value 2 in place of 1, and the same late-bound Tag
     ''' comparison and timing rules apply. The two filters act on disjoint sets of dice, since a

@@ -1,5 +1,3 @@
-Imports System.Media
-
 Partial Public Class frmDice1
     Inherits System.Windows.Forms.Form
 

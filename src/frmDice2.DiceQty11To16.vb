@@ -4,10 +4,6 @@ Option Strict On
 Partial Public Class frmDice2
     Inherits System.Windows.Forms.Form
 
-#Region "Variables globall"
-
-#End Region
-
 #Region "Menu Navigation"
 
     ''' <summary>
