@@ -14,7 +14,7 @@ Partial Public Class frmDice2
                 ' Random.Next excludes its upper bound, so Next(1, 7) gives 1 to 6. RandomClass
                 ' must already hold a Random instance, or this line throws NullReferenceException
                 ' on the first die.
-                intRandomNumber = RandomClass.Next(1, (7))
+                intRandomNumber = RandomClass.Next(1, 7)
                 'Is the Random Number between 1 and 6? If it fails to match the criteria then the result will be discarded and reprocessed since the loop starts over from the beginning.
             Loop Until intRandomNumber >= 1 And intRandomNumber <= 6
 
@@ -29,130 +29,129 @@ Partial Public Class frmDice2
                 Case 1
                     ' The file name is the colour, an underscore and the face. A red die showing 4
                     ' loads "red_4.png" from the dice folder. Until a colour is picked,
-                    ' strDiceColor is Nothing, and the & operator treats it as an empty string,
-                    ' giving "_4.png". Image.FromFile throws if the file is missing. That ends the
-                    ' sub, leaving the earlier dice updated and skipping the button changes after
-                    ' the loop.
-                    pbx1.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    ' strDiceColor is "snot". Image.FromFile throws if the file is missing. That
+                    ' ends the sub, leaving the earlier dice updated and skipping the button
+                    ' changes after the loop.
+                    pbx1.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     ' The Tag holds the face as a String, such as "4", while the reset menu stores
                     ' the Integer 0. Code that reads Tag must accept both types.
                     pbx1.Tag = strRandomResults
                 Case 2
-                    pbx2.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx2.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx2.Tag = strRandomResults
                 Case 3
-                    pbx3.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx3.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx3.Tag = strRandomResults
                 Case 4
-                    pbx4.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx4.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx4.Tag = strRandomResults
                 Case 5
-                    pbx5.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx5.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx5.Tag = strRandomResults
                 Case 6
-                    pbx6.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx6.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx6.Tag = strRandomResults
                 Case 7
-                    pbx7.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx7.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx7.Tag = strRandomResults
                 Case 8
-                    pbx8.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx8.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx8.Tag = strRandomResults
                 Case 9
-                    pbx9.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx9.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx9.Tag = strRandomResults
                 Case 10
-                    pbx10.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx10.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx10.Tag = strRandomResults
                 Case 11
-                    pbx11.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx11.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx11.Tag = strRandomResults
                 Case 12
-                    pbx12.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx12.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx12.Tag = strRandomResults
                 Case 13
-                    pbx13.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx13.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx13.Tag = strRandomResults
                 Case 14
-                    pbx14.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx14.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx14.Tag = strRandomResults
                 Case 15
-                    pbx15.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx15.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx15.Tag = strRandomResults
                 Case 16
-                    pbx16.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx16.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx16.Tag = strRandomResults
                 Case 17
-                    pbx17.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx17.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx17.Tag = strRandomResults
                 Case 18
-                    pbx18.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx18.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx18.Tag = strRandomResults
                 Case 19
-                    pbx19.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx19.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx19.Tag = strRandomResults
                 Case 20
-                    pbx20.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx20.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx20.Tag = strRandomResults
                 Case 21
-                    pbx21.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx21.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx21.Tag = strRandomResults
                 Case 22
-                    pbx22.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx22.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx22.Tag = strRandomResults
                 Case 23
-                    pbx23.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx23.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx23.Tag = strRandomResults
                 Case 24
-                    pbx24.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx24.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx24.Tag = strRandomResults
                 Case 25
-                    pbx25.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx25.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx25.Tag = strRandomResults
                 Case 26
-                    pbx26.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx26.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx26.Tag = strRandomResults
                 Case 27
-                    pbx27.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx27.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx27.Tag = strRandomResults
                 Case 28
-                    pbx28.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx28.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx28.Tag = strRandomResults
                 Case 29
-                    pbx29.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx29.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx29.Tag = strRandomResults
                 Case 30
-                    pbx30.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx30.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx30.Tag = strRandomResults
                 Case 31
-                    pbx31.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx31.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx31.Tag = strRandomResults
                 Case 32
-                    pbx32.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx32.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx32.Tag = strRandomResults
                 Case 33
-                    pbx33.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx33.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx33.Tag = strRandomResults
                 Case 34
-                    pbx34.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx34.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx34.Tag = strRandomResults
                 Case 35
-                    pbx35.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx35.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx35.Tag = strRandomResults
                 Case 36
-                    pbx36.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx36.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx36.Tag = strRandomResults
                 Case 37
-                    pbx37.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx37.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx37.Tag = strRandomResults
                 Case 38
-                    pbx38.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx38.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx38.Tag = strRandomResults
                 Case 39
-                    pbx39.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx39.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx39.Tag = strRandomResults
                 Case 40
-                    pbx40.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & (strDiceColor) & "_" & (strRandomResults) & ".png")
+                    pbx40.Image = Image.FromFile("C:\Warhammer 40k Dice Simulator 2012\images\dice\" & strDiceColor & "_" & strRandomResults & ".png")
                     pbx40.Tag = strRandomResults
             End Select
 
